@@ -1,0 +1,64 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents D5_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D5_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D4_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D4_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D3_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D3_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D2_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D2_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D1_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D1_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D0_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D0_L As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonDisconnect As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ImageList0 As System.Windows.Forms.ImageList
+    Friend WithEvents ButtonReadBits As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonWriteBytes As System.Windows.Forms.Button
+    Friend WithEvents ButtonReadBytes As System.Windows.Forms.Button
+    Friend WithEvents LabelDelimiter As System.Windows.Forms.Label
+    Friend WithEvents ButtonEraseTx As System.Windows.Forms.Button
+    Friend WithEvents ButtonEraseRx As System.Windows.Forms.Button
+    Friend WithEvents cbFTDI As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents LabelDevice As System.Windows.Forms.Label
+    Friend WithEvents mDevice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mFind As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lbBitMode As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lbPinMode As System.Windows.Forms.Label
+    Friend WithEvents lbOutput As System.Windows.Forms.Label
+    Friend WithEvents lbInput As System.Windows.Forms.Label
+    Friend WithEvents cmTxCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmTxSelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cnTxCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmRx As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmRxCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmRxSelextAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents lbTxDataFormat As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNone As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonAddPreFixC As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddPreFixB As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddPreFixNone As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonAddComma As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddSpace As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddNone As System.Windows.Forms.RadioButton
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxQuote As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+
+End Class
