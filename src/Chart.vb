@@ -108,7 +108,7 @@ Public Class Chart
     ''' グラフ描画
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub Draw_Graph()
+    Friend Sub Draw_Graph()
         ' This method runs on every resize, scroll and button press, so the click handler is
         ' detached first and re-attached only when data exists; otherwise each redraw would add
         ' another subscription and one click would show several tooltips.

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
@@ -1996,5 +2012,143 @@ Partial Public Class MainForm
 
     End Sub
 
+    Friend WithEvents MenuStrip As MenuStrip
+    Friend WithEvents mFile As ToolStripMenuItem
+    Friend WithEvents mExit As ToolStripMenuItem
+    Friend WithEvents SplitContainer1 As SplitContainer
+    Friend WithEvents SplitContainer2 As SplitContainer
+    Friend WithEvents ListBox As System.Windows.Forms.ListBox
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SignalPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents LabelDataBus As System.Windows.Forms.Label
+    Friend WithEvents Label0 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents IO0 As System.Windows.Forms.Panel
+    Friend WithEvents IO1 As System.Windows.Forms.Panel
+    Friend WithEvents IO2 As System.Windows.Forms.Panel
+    Friend WithEvents IO3 As System.Windows.Forms.Panel
+    Friend WithEvents IO4 As System.Windows.Forms.Panel
+    Friend WithEvents IO5 As System.Windows.Forms.Panel
+    Friend WithEvents IO6 As System.Windows.Forms.Panel
+    Friend WithEvents IO7 As System.Windows.Forms.Panel
+    Friend WithEvents _D2_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D2_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D4_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D4_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D0_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D0_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D1_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D1_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D3_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D3_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D6_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D6_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D7_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D7_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents _D5_OUT As System.Windows.Forms.RadioButton
+    Friend WithEvents _D5_IN As System.Windows.Forms.RadioButton
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents ButtonFind As System.Windows.Forms.Button
+    Friend WithEvents tbRX As System.Windows.Forms.TextBox
+    Friend WithEvents tbTX As System.Windows.Forms.TextBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonConnect As System.Windows.Forms.Button
+    Friend WithEvents ButtonWriteBits As System.Windows.Forms.Button
+    Friend WithEvents cmTx As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmTxPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioButtonSpace As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonCommma As System.Windows.Forms.RadioButton
+    Friend WithEvents cbMode As System.Windows.Forms.ComboBox
+    Friend WithEvents cbLatency As System.Windows.Forms.ComboBox
+    Friend WithEvents cbBaud As System.Windows.Forms.ComboBox
+    Friend WithEvents lbLatency As System.Windows.Forms.Label
+    Friend WithEvents lbBaudRate As System.Windows.Forms.Label
+    Friend WithEvents lbSelectBitMode As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents O7 As System.Windows.Forms.Panel
+    Friend WithEvents O6 As System.Windows.Forms.Panel
+    Friend WithEvents O5 As System.Windows.Forms.Panel
+    Friend WithEvents O4 As System.Windows.Forms.Panel
+    Friend WithEvents O3 As System.Windows.Forms.Panel
+    Friend WithEvents O2 As System.Windows.Forms.Panel
+    Friend WithEvents O1 As System.Windows.Forms.Panel
+    Friend WithEvents O0 As System.Windows.Forms.Panel
+    Friend WithEvents D7_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D7_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D6_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D6_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D5_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D5_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D4_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D4_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D3_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D3_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D2_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D2_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D1_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D1_L As System.Windows.Forms.RadioButton
+    Friend WithEvents D0_H As System.Windows.Forms.RadioButton
+    Friend WithEvents D0_L As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonDisconnect As System.Windows.Forms.Button
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ImageList0 As System.Windows.Forms.ImageList
+    Friend WithEvents ButtonReadBits As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ButtonWriteBytes As System.Windows.Forms.Button
+    Friend WithEvents ButtonReadBytes As System.Windows.Forms.Button
+    Friend WithEvents LabelDelimiter As System.Windows.Forms.Label
+    Friend WithEvents ButtonEraseTx As System.Windows.Forms.Button
+    Friend WithEvents ButtonEraseRx As System.Windows.Forms.Button
+    Friend WithEvents cbFTDI As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents LabelDevice As System.Windows.Forms.Label
+    Friend WithEvents mDevice As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mFind As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents lbBitMode As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents lbPinMode As System.Windows.Forms.Label
+    Friend WithEvents lbOutput As System.Windows.Forms.Label
+    Friend WithEvents lbInput As System.Windows.Forms.Label
+    Friend WithEvents cmTxCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmTxSelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cnTxCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmRx As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmRxCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmRxSelextAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents lbTxDataFormat As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonNone As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonAddPreFixC As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddPreFixB As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddPreFixNone As System.Windows.Forms.RadioButton
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonAddComma As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddSpace As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonAddNone As System.Windows.Forms.RadioButton
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxQuote As System.Windows.Forms.CheckBox
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents mGetDriver As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents ButtonDisplayChart As System.Windows.Forms.Button
 
 End Class

@@ -4,7 +4,192 @@ Imports System.Runtime.InteropServices
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
+    '' 受信データの表示形式 (プレフィックス、区切り文字、ダブルクォート)
+    Private _PreFixB As Boolean
+    Private _PreFixC As Boolean
+    Private _AddSpace As Boolean
+    Private _AddComma As Boolean
+    Private _AddQuote As Boolean
+
+    '' 入力信号のランプに表示する最後の入力データ
+    Private _InputSignal As Byte
+
 #Region "イベント処理  手動"
+
+#Region "起動"
+    Private Sub MainForm_Load(sender As Object, e As System.EventArgs) _
+        Handles MyBase.Load
+
+        Dim n As Integer
+
+        ' FT_SetLatencyTimer accepts 2 to 255 ms. The driver's defaults, 9600 baud and 16 ms, are
+        ' selected so that Connect always sends valid values.
+        For n = 2 To 255
+            cbLatency.Items.Add(n.ToString())
+        Next
+        cbLatency.SelectedItem = "16"
+        cbBaud.SelectedItem = "9600"
+
+    End Sub
+#End Region
+
+#Region "消去"
+    Private Sub ButtonEraseRx_Click(sender As Object, e As System.EventArgs) _
+        Handles ButtonEraseRx.Click
+
+        tbRX.Clear()
+
+    End Sub
+
+    Private Sub ButtonEraseTx_Click(sender As Object, e As System.EventArgs) _
+        Handles ButtonEraseTx.Click
+
+        tbTX.Clear()
+
+    End Sub
+#End Region
+
+#Region "コピー／貼り付け Tx"
+    Private Sub cmTxCopy_Click(sender As Object, e As System.EventArgs) _
+        Handles cmTxCopy.Click
+
+        tbTX.Copy()
+
+    End Sub
+
+    Private Sub cmTxPaste_Click(sender As Object, e As System.EventArgs) _
+        Handles cmTxPaste.Click
+
+        tbTX.Paste()
+
+    End Sub
+
+    Private Sub tbTX_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) _
+        Handles tbTX.MouseDown
+
+        ' Before the menu opens on a right click, cut and copy need a selection and paste needs
+        ' text on the clipboard.
+        If e.Button = MouseButtons.Right Then
+            cnTxCut.Enabled = tbTX.SelectionLength > 0
+            cmTxCopy.Enabled = tbTX.SelectionLength > 0
+            cmTxPaste.Enabled = Clipboard.ContainsText()
+        End If
+
+    End Sub
+#End Region
+
+#Region "送信データ形式について"
+    Private Sub lbTxDataFormat_Click(sender As Object, e As System.EventArgs) _
+        Handles lbTxDataFormat.Click
+
+        MsgBox("送信データは 16 進数（00 ～ FF）で入力します。プレフィックスは付けません。" & ControlChars.CrLf & _
+               "区切り文字 スペース：例 AA 55 0F" & ControlChars.CrLf & _
+               "区切り文字 コンマ：例 AA,55,0F" & ControlChars.CrLf & _
+               "区切り文字 なし：2 桁ずつ 例 AA550F", MsgBoxStyle.Information)
+
+    End Sub
+
+    Private Sub lbTxDataFormat_MouseHover(sender As Object, e As System.EventArgs) _
+        Handles lbTxDataFormat.MouseHover
+
+        lbTxDataFormat.Cursor = Cursors.Hand
+
+    End Sub
+#End Region
+
+#Region "受信データの表示形式"
+    Private Sub RadioButtonAddPreFix_CheckedChanged(sender As Object, e As System.EventArgs) _
+        Handles RadioButtonAddPreFixNone.CheckedChanged, RadioButtonAddPreFixB.CheckedChanged, _
+                RadioButtonAddPreFixC.CheckedChanged
+
+        _PreFixB = RadioButtonAddPreFixB.Checked
+        _PreFixC = RadioButtonAddPreFixC.Checked
+
+    End Sub
+
+    Private Sub RadioButtonAdd_CheckedChanged(sender As Object, e As System.EventArgs) _
+        Handles RadioButtonAddNone.CheckedChanged, RadioButtonAddSpace.CheckedChanged, _
+                RadioButtonAddComma.CheckedChanged
+
+        _AddSpace = RadioButtonAddSpace.Checked
+        _AddComma = RadioButtonAddComma.Checked
+
+    End Sub
+
+    Private Sub CheckBoxQuote_CheckedChanged(sender As Object, e As System.EventArgs) _
+        Handles CheckBoxQuote.CheckedChanged
+
+        _AddQuote = CheckBoxQuote.Checked
+
+    End Sub
+#End Region
+
+#Region "入出力／出力信号の設定"
+    Private Sub PinDirection_CheckedChanged(sender As Object, e As System.EventArgs) _
+        Handles _D0_OUT.CheckedChanged, _D1_OUT.CheckedChanged, _D2_OUT.CheckedChanged, _
+                _D3_OUT.CheckedChanged, _D4_OUT.CheckedChanged, _D5_OUT.CheckedChanged, _
+                _D6_OUT.CheckedChanged, _D7_OUT.CheckedChanged
+
+        Dim rbOut() As RadioButton = {_D0_OUT, _D1_OUT, _D2_OUT, _D3_OUT, _D4_OUT, _D5_OUT, _D6_OUT, _D7_OUT}
+        Dim rbHi() As RadioButton = {D0_H, D1_H, D2_H, D3_H, D4_H, D5_H, D6_H, D7_H}
+        Dim rbLo() As RadioButton = {D0_L, D1_L, D2_L, D3_L, D4_L, D5_L, D6_L, D7_L}
+        Dim n As Integer
+
+        ' Each pin's 入力/出力 pair shares one panel, so this runs whenever either button changes.
+        ' Bit n of PinMode is 1 while Dn is an output, and only outputs take a Hi/Lo level.
+        PinMode = 0
+        For n = 0 To 7
+            If rbOut(n).Checked Then
+                PinMode = PinMode Or CByte(1 << n)
+            End If
+            rbHi(n).Enabled = rbOut(n).Checked
+            rbLo(n).Enabled = rbOut(n).Checked
+        Next
+
+        UpdateStatus()
+
+    End Sub
+
+    Private Sub OutputSignal_CheckedChanged(sender As Object, e As System.EventArgs) _
+        Handles D0_H.CheckedChanged, D1_H.CheckedChanged, D2_H.CheckedChanged, D3_H.CheckedChanged, _
+                D4_H.CheckedChanged, D5_H.CheckedChanged, D6_H.CheckedChanged, D7_H.CheckedChanged
+
+        Dim rbHi() As RadioButton = {D0_H, D1_H, D2_H, D3_H, D4_H, D5_H, D6_H, D7_H}
+        Dim n As Integer
+
+        ' Bit n of OutputSignal is 1 while Dn is set to Hi.
+        OutputSignal = 0
+        For n = 0 To 7
+            If rbHi(n).Checked Then
+                OutputSignal = OutputSignal Or CByte(1 << n)
+            End If
+        Next
+
+        UpdateStatus()
+
+    End Sub
+
+    Private Sub SignalPanel_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) _
+        Handles SignalPanel.Paint
+
+        Dim nWidths() As Integer = SignalPanel.GetColumnWidths()
+        Dim nHeights() As Integer = SignalPanel.GetRowHeights()
+        Dim x As Integer
+        Dim y As Integer
+        Dim n As Integer
+
+        ' The 入力信号 column (column 3) gets one lamp per data bit in rows 1 to 8: image 1 (ON)
+        ' for High, image 0 (OFF) for Low.
+        x = nWidths(0) + nWidths(1) + nWidths(2) + (nWidths(3) - ImageList0.ImageSize.Width) \ 2
+        y = nHeights(0)
+        For n = 0 To 7
+            ImageList0.Draw(e.Graphics, x, y + (nHeights(n + 1) - ImageList0.ImageSize.Height) \ 2, _
+                            (_InputSignal >> n) And 1)
+            y = y + nHeights(n + 1)
+        Next
+
+    End Sub
+#End Region
 
 #Region "全選択"
     Private Sub cmTxSelectAll_Click(sender As Object, e As System.EventArgs) _
@@ -67,7 +252,8 @@ Partial Public Class MainForm
 #End Region
 
 #Region "ドライバの入手"
-    Private Sub mGetDriver_Click(sender As Object, e As System.EventArgs)
+    Private Sub mGetDriver_Click(sender As Object, e As System.EventArgs) _
+        Handles mGetDriver.Click
 
         Try
             Process.Start("http://www.ftdichip.com/")
@@ -403,7 +589,8 @@ Partial Public Class MainForm
     ''' チャートの表示
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub ButtonDisplayChart_Click_1(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonDisplayChart_Click_1(sender As System.Object, e As System.EventArgs) _
+        Handles ButtonDisplayChart.Click
 
         Try
 
@@ -614,6 +801,89 @@ CloseBitMode:
 #End Region
 
 #Region "バイト単位データの操作等"
+
+    ''' <summary>
+    ''' ビット モード、入出力、出力の表示を更新
+    ''' </summary>
+    ''' <remarks></remarks>
+    Private Sub UpdateStatus()
+
+        Select Case BitMode
+            Case 1
+                lbBitMode.Text = "Bit モード：Asynchronous Bit Bang"
+            Case 4
+                lbBitMode.Text = "Bit モード：Synchronous Bit Bang"
+            Case Else
+                lbBitMode.Text = "Bit モード：Unknown"
+        End Select
+
+        lbPinMode.Text = "入出力: " & Dec2Hex(PinMode, 2) & "h"
+        lbOutput.Text = "出力: " & Dec2Hex(OutputSignal, 2) & "h"
+
+    End Sub
+
+    ''' <summary>
+    ''' 入力信号のランプを表示し、チャートが開いていれば再描画する
+    ''' </summary>
+    ''' <param name="byData"></param>
+    ''' <remarks></remarks>
+    Private Sub DisplaySignal(ByVal byData As Byte)
+
+        _InputSignal = byData
+        SignalPanel.Invalidate()
+
+        If Application.OpenForms("Chart") IsNot Nothing Then
+            Chart.Draw_Graph()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' 送信データを FT_Out_Buffer に取得する
+    ''' </summary>
+    ''' <param name="nDataBytes">送信バイト数</param>
+    ''' <returns>送信データを読み取れたとき True</returns>
+    ''' <remarks></remarks>
+    Private Function Get_TxData(ByRef nDataBytes As Integer) As Boolean
+
+        Dim sText As String = tbTX.Text.Trim()
+        Dim sItems() As String
+        Dim n As Integer
+
+        If sText = "" Then
+            MsgBox("送信データを入力してください。", MsgBoxStyle.Exclamation)
+            Return False
+        End If
+
+        ' The delimiter chosen beside 送信データ形式について splits the text; with なし every two
+        ' hex digits make one byte.
+        If RadioButtonSpace.Checked Then
+            sItems = sText.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+        ElseIf RadioButtonCommma.Checked Then
+            sItems = sText.Split(","c)
+        Else
+            ReDim sItems((sText.Length + 1) \ 2 - 1)
+            For n = 0 To sItems.Length - 1
+                sItems(n) = Mid(sText, n * 2 + 1, 2)
+            Next
+        End If
+
+        ReDim FT_Out_Buffer(sItems.Length - 1)
+        For n = 0 To sItems.Length - 1
+            If Not Byte.TryParse(sItems(n).Trim(), Globalization.NumberStyles.AllowHexSpecifier, _
+                                 Nothing, FT_Out_Buffer(n)) Then
+                MsgBox("送信データ「" & sItems(n) & "」は 16 進数の 1 バイト（00 ～ FF）ではありません。", _
+                       MsgBoxStyle.Exclamation)
+                Return False
+            End If
+        Next
+
+        ' The read buffer gets the same size, since each written byte gives one byte back.
+        ReDim FT_In_Buffer(sItems.Length - 1)
+        nDataBytes = sItems.Length
+        Return True
+
+    End Function
 
     ''' <summary>
     ''' １バイト 分の ビット データ の書き込み
