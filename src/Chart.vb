@@ -110,9 +110,9 @@ Public Class Chart
     ''' <remarks></remarks>
     Friend Sub Draw_Graph()
         ' This method runs on every resize, scroll and button press, so the click handler is
-        ' detached first and re-attached only when data exists; otherwise each redraw would add
-        ' another subscription and one click would show several tooltips.
-        RemoveHandler pb.MouseDown, AddressOf pb_MouseHover
+        ' detached and re-attached only when data exists; otherwise each redraw would add
+        ' another subscription and one click would show several tooltips. Both happen together
+        ' after the width is set, because a width change runs this method once more in between.
         Dim n As Integer = D.GetLength(1)
         Dim x, y, w, h, i, j As Integer
         Dim ey, ey3, dyoko As Integer
@@ -159,6 +159,7 @@ Public Class Chart
         ' With D(0,0) at -1 only the side panel's labels and lines are drawn, and no click handler
         ' is attached.
         If D(0, 0) = -1 Then Exit Sub
+        RemoveHandler pb.MouseDown, AddressOf pb_MouseHover
         AddHandler pb.MouseDown, AddressOf pb_MouseHover
 
         'グリッドを描画する
