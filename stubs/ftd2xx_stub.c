@@ -145,6 +145,7 @@ FT_STATUS FT_Open(int index, void **handle)
     d->open = 1;
     d->mask = 0;
     d->mode = 0;
+    d->driven = 0;
     d->queued = 0;
     d->baud = 9600;
     d->latency = 16;
