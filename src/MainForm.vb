@@ -810,9 +810,9 @@ CloseBitMode:
 
         Select Case BitMode
             Case 1
-                lbBitMode.Text = "Bit モード：Asynchronous Bit Bang"
+                lbBitMode.Text = "Bit モード：Async"
             Case 4
-                lbBitMode.Text = "Bit モード：Synchronous Bit Bang"
+                lbBitMode.Text = "Bit モード：Sync"
             Case Else
                 lbBitMode.Text = "Bit モード：Unknown"
         End Select

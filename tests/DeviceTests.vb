@@ -74,7 +74,7 @@ Public Class DeviceTests
             Assert.Empty(shown)
             Assert.Equal(1, BitMode)
             Assert.True(app.Ui(Function() app.Main.ButtonConnect.Enabled))
-            Assert.Equal("Bit モード：Asynchronous Bit Bang", app.Ui(Function() app.Main.lbBitMode.Text))
+            Assert.Equal("Bit モード：Async", app.Ui(Function() app.Main.lbBitMode.Text))
         End Using
     End Sub
 
