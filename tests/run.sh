@@ -9,8 +9,10 @@ dotnet build tests/BitBangingTest.Tests.vbproj -nologo -v quiet || exit 1
 runner="$(dotnet nuget locals global-packages --list | sed 's/^[^:]*: *//')/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 tests=tests/bin/Debug/net48/BitBangingTest.Tests.dll
 mkdir -p tests/TestResults
+# Each test starts the program on a thread of its own; Mono's X input method support crashes
+# when forms come and go on several threads, so it is turned off.
 xunit() {
-  xvfb-run -a -s "-screen 0 1280x1024x24" env "$@"
+  xvfb-run -a -s "-screen 0 1280x1024x24" env MONO_WINFORMS_XIM_STYLE=disabled "$@"
 }
 xunit LD_LIBRARY_PATH="$PWD/stubs" mono "$runner" "$tests" -parallel none -noappdomain \
   -notrait Driver=Missing -xml tests/TestResults/stand-in.xml
