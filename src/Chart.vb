@@ -7,7 +7,7 @@ Public Class Chart
     Private PenColor(7) As System.Drawing.Color
     Private GridColor As Color = Drawing.Color.Green
     ''' <summary>
-    ''' Pixels per sample; the width calculation (n * 5) and the click lookup (e.X / 5) use the
+    ''' Pixels per sample; the width calculation (n * 5) and the click lookup (e.X \ 5) use the
     ''' literal 5, so they must change together.
     ''' </summary>
     Private XSPAN As Integer = 5
@@ -91,10 +91,9 @@ Public Class Chart
     Private Sub pb_MouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
             Dim str As String
-            ' e.X / 5 is floating division and the index is rounded to nearest: X = 12 reads
-            ' sample 2, X = 13 reads sample 3. An index the buffer lacks raises an exception and
-            ' ends in the message box below.
-            str = BitBangTestH.Dec2Hex(DataBuffer(e.X / 5), 2) & "h"
+            ' e.X \ 5 is integer division, so X = 10 to 14 all read sample 2. An index the buffer
+            ' lacks raises an exception and ends in the message box below.
+            str = BitBangTestH.Dec2Hex(DataBuffer(e.X \ 5), 2) & "h"
             ToolTip.Show(str, pb, e.Location.X, e.Location.Y + 20, 1000)
         Catch ex As Exception
             MsgBox("マウス座標のデータの取得に失敗しました。", MsgBoxStyle.Exclamation)
@@ -149,16 +148,22 @@ Public Class Chart
             Dim str As String = "D" + j.ToString
             Dim ft As New Font("MS UI Gothic", 12, FontStyle.Bold)
             g2.DrawString(str, ft, Brushes.White, 8, (j + 1) * cellY + 7)
+            ft.Dispose()
         Next
         'グリッドを描画する
         For j = 0 To 9
             g2.DrawLine(myPen, 0, j * cellY, w, j * cellY)
         Next
+        g2.Dispose()
 
 
         ' With D(0,0) at -1 only the side panel's labels and lines are drawn, and no click handler
         ' is attached.
-        If D(0, 0) = -1 Then Exit Sub
+        If D(0, 0) = -1 Then
+            myPen.Dispose()
+            g.Dispose()
+            Exit Sub
+        End If
         RemoveHandler pb.MouseDown, AddressOf pb_MouseHover
         AddHandler pb.MouseDown, AddressOf pb_MouseHover
 
@@ -174,6 +179,7 @@ Public Class Chart
             Dim str As String = (i * 8).ToString
             Dim f As New Font("MS UI Gothic", 8, FontStyle.Bold)
             g.DrawString(str, f, Brushes.White, XSPAN * 8 * i + 1, cellY - 9)
+            f.Dispose()
         Next
         p1 = 0
         For i = 0 To 7
@@ -215,7 +221,9 @@ Public Class Chart
                     End If
                 End If
             Next
+            pn.Dispose()
         Next
+        myPen.Dispose()
         g.Dispose()
     End Sub
 #End Region

@@ -464,7 +464,7 @@ Partial Public Class MainForm
             lbSelectBitMode.BackColor = Color.Yellow
         Next n
 
-        ButtonConnect.Enabled = True
+        ButtonConnect.Enabled = False
         ButtonDisconnect.Enabled = True
 
     End Sub
@@ -709,8 +709,8 @@ Partial Public Class MainForm
     ''' <remarks></remarks>
     Private Function OpenDevice() As Boolean
 
-        ' The steps run in this order: open, baud rate, latency. A failure after the open returns
-        ' False while the handle is still open and DeviceOpened is False.
+        ' The steps run in this order: open, baud rate, latency. A failure after the open closes
+        ' the handle again and returns False with DeviceOpened False.
         FT_Status = Open_USB_Device_By_Index(FT_DeviceIndex)
         If FT_Status <> 0 Then
             MsgBox("デバイス を開くことができませんでした。" & _
@@ -726,6 +726,7 @@ Partial Public Class MainForm
             MsgBox("ボーレート を設定することができませんでした。" & _
                    "ボーレート = " & FT_Current_Baud.ToString, _
                     MsgBoxStyle.Exclamation)
+            Close_USB_Device()
             Return False
         End If
 
@@ -734,6 +735,7 @@ Partial Public Class MainForm
             MsgBox("レイテンシー タイマー を設定することができませんでした。" & _
                    "遅延時間 = " & FT_Latency.ToString, _
                    MsgBoxStyle.Exclamation)
+            Close_USB_Device()
             Return False
         End If
 
@@ -758,7 +760,7 @@ Partial Public Class MainForm
 
             ' Before closing, the pins are switched to inputs (mask 0, mode 1), a 0 is written,
             ' and the bit mode is reset. If any of these steps fails, control jumps to
-            ' CloseBitMode.
+            ' CloseBitMode, and the device is still reset and closed.
             FT_Status = Set_USB_Device_Bit_Mode(0, 1)
             If FT_Status <> 0 Then
                 MsgBox("ビット モード を設定することができませんでした（" & _
@@ -782,6 +784,7 @@ Partial Public Class MainForm
         End If
 
         ' The result of the reset is not checked. Only the close result decides the return value.
+CloseBitMode:
         Reset_USB_Device()
 
         FT_Status = Close_USB_Device()
@@ -793,9 +796,6 @@ Partial Public Class MainForm
         DeviceOpened = False
         Return True
 
-' Reaching this label returns False, the default for Boolean. The device is not closed and
-' DeviceOpened stays True, so ButtonDisconnect_Click leaves the buttons as they were.
-CloseBitMode:
     End Function
 
 #End Region
@@ -1101,18 +1101,19 @@ CloseBitMode:
         Dim nType As Integer
         Dim sDescription As String
         Dim sSerial As String = Space(16)
+        Dim hDevice As IntPtr
 
         sDescription = Space(FT_BITMODE_SYNC_FIFO)
 
-        ' This opens and closes each device through the shared FT_Handle, so it replaces the
-        ' handle of any device that is already connected. If the open or the query fails,
+        ' This opens and closes each device through a handle of its own, so the handle of a
+        ' connected device stays in FT_Handle. If the open or the query fails,
         ' FT_Description, FT_Serial_Number and FT_Type keep the values of the previous device.
-        FT_Status = FT_OpenByIndex(iDevice, FT_Handle)
+        FT_Status = FT_OpenByIndex(iDevice, hDevice)
         If FT_Status = 0 Then
 
             Dim sID As String
 
-            FT_Status = FT_GetDeviceInfo(FT_Handle, nType, nID, sSerial, sDescription, 0)
+            FT_Status = FT_GetDeviceInfo(hDevice, nType, nID, sSerial, sDescription, 0)
             If FT_Status = 0 Then
 
                 ' The driver fills the space-padded buffer with text that ends in a null, and only
@@ -1150,8 +1151,8 @@ CloseBitMode:
                 Loop
                 FT_VID_PID = sID
 
-                FT_Close(FT_Handle)
             End If
+            FT_Close(hDevice)
         End If
 
     End Function

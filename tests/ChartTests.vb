@@ -29,6 +29,8 @@ Public Class ChartTests
             Dim sample = ClickTraces(app, chart, 5)
             Assert.Empty(sample.Item2)
             Assert.Equal("A1h", sample.Item1)
+            ' x = 13 lies in the right half of sample 2's 5-pixel column.
+            Assert.Equal("A2h", ClickTraces(app, chart, 13).Item1)
             Assert.Equal({"マウス座標のデータの取得に失敗しました。"}, ClickTraces(app, chart, 400).Item2)
 
             app.Ui(Sub() chart.Close())

@@ -128,6 +128,22 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub ASearchWhileConnectedKeepsTheConnectedDevice()
+        Using app As New RunningProgram(devices:=TwoDevices)
+            app.Ui(Sub() app.Main.ButtonFind.PerformClick())
+            app.Ui(Sub() app.Main.cbFTDI.SelectedIndex = 0)
+            app.Ui(Sub() app.Main.cbMode.SelectedIndex = 0)
+            Assert.Empty(app.Ui(Sub() app.Main.ButtonConnect.PerformClick()))
+
+            ' The search opens and closes device 1, the one that is not connected.
+            app.Ui(Sub() app.Main.ButtonFind.PerformClick())
+
+            Assert.Empty(app.Ui(Sub() app.Main.ButtonDisconnect.PerformClick()))
+            Assert.False(DeviceOpened)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AFailedOpenShowsItsMessageAndKeepsConnect()
         Using app As New RunningProgram()
             app.Ui(Sub()
