@@ -7,8 +7,7 @@ Public Class Chart
     Private PenColor(7) As System.Drawing.Color
     Private GridColor As Color = Drawing.Color.Green
     ''' <summary>
-    ''' Pixels per sample; the width calculation (n * 5) and the click lookup (e.X \ 5) use the
-    ''' literal 5, so they must change together.
+    ''' Pixels per sample, used by the width calculation, the drawing and the click lookup.
     ''' </summary>
     Private XSPAN As Integer = 5
 #End Region
@@ -88,12 +87,12 @@ Public Class Chart
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub pb_MouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub pb_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
             Dim str As String
-            ' e.X \ 5 is integer division, so X = 10 to 14 all read sample 2. An index the buffer
-            ' lacks raises an exception and ends in the message box below.
-            str = BitBangTestH.Dec2Hex(DataBuffer(e.X \ 5), 2) & "h"
+            ' e.X \ XSPAN is integer division, so X = 10 to 14 all read sample 2. An index the
+            ' buffer lacks raises an exception and ends in the message box below.
+            str = BitBangTestH.Dec2Hex(DataBuffer(e.X \ XSPAN), 2) & "h"
             ToolTip.Show(str, pb, e.Location.X, e.Location.Y + 20, 1000)
         Catch ex As Exception
             MsgBox("マウス座標のデータの取得に失敗しました。", MsgBoxStyle.Exclamation)
@@ -125,7 +124,7 @@ Public Class Chart
         Else
             ' Changing Width raises SizeChanged, which calls this method once more; that nested
             ' call assigns the same width, so no further event follows.
-            pb.Width = n * 5
+            pb.Width = n * XSPAN
         End If
         '描画用グラフィックスを取得する
         Dim g2 As Graphics
@@ -164,8 +163,8 @@ Public Class Chart
             g.Dispose()
             Exit Sub
         End If
-        RemoveHandler pb.MouseDown, AddressOf pb_MouseHover
-        AddHandler pb.MouseDown, AddressOf pb_MouseHover
+        RemoveHandler pb.MouseDown, AddressOf pb_MouseDown
+        AddHandler pb.MouseDown, AddressOf pb_MouseDown
 
         'グリッドを描画する
         For j = 0 To 9
