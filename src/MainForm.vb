@@ -589,7 +589,7 @@ Partial Public Class MainForm
     ''' チャートの表示
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub ButtonDisplayChart_Click_1(sender As System.Object, e As System.EventArgs) _
+    Private Sub ButtonDisplayChart_Click(sender As System.Object, e As System.EventArgs) _
         Handles ButtonDisplayChart.Click
 
         Try
@@ -908,16 +908,13 @@ CloseBitMode:
                 Exit Sub
             End If
 
-            Dim byData As Byte
-            byData = OutputSignal
-
             FT_Status = Write_Data_Bits(OutputSignal, 1)
             If FT_Status <> 0 Then
                 MsgBox("ビット データ " & Dec2Hex(OutputSignal, 2) & "h を書き込むことができませんでした。", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
         Catch ex As Exception
-            MsgBox("ビット データ " & "の書き込みで例外エラーが起きました。" & ControlChars.CrLf & ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox("ビット データ " & "の書き込みで例外エラーが起きました。" & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -952,7 +949,7 @@ CloseBitMode:
 
         Catch ex As Exception
             MsgBox("ビット データ " & "の取得で例外エラーが起きました。" & ControlChars.CrLf & _
-                    ex.Message.ToString, MsgBoxStyle.Critical)
+                    ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -1050,7 +1047,7 @@ CloseBitMode:
             MsgBox(nDataBytes.ToString & " バイト分の " & "データ を送受信しました。", MsgBoxStyle.Information)
 
         Catch ex As Exception
-            MsgBox("バイト データ " & "の読み書きで例外エラーが起きました。" & ControlChars.CrLf & ex.Message.ToString, MsgBoxStyle.Critical)
+            MsgBox("バイト データ " & "の読み書きで例外エラーが起きました。" & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -1069,7 +1066,7 @@ CloseBitMode:
             ' Bit p of the byte goes to row p, with one column per byte. For example, A5h
             ' (10100101) gives D(0)=1, D(1)=0, D(2)=1, D(5)=1 and D(7)=1, and the other rows get
             ' 0.
-            D(p, nNumber) = (byData >> (p And &H7)) And &H1
+            D(p, nNumber) = (byData >> p) And 1
         Next
 
     End Sub
@@ -1103,7 +1100,7 @@ CloseBitMode:
         Dim sSerial As String = Space(16)
         Dim hDevice As IntPtr
 
-        sDescription = Space(FT_BITMODE_SYNC_FIFO)
+        sDescription = Space(64)
 
         ' This opens and closes each device through a handle of its own, so the handle of a
         ' connected device stays in FT_Handle. If the open or the query fails,
@@ -1162,7 +1159,7 @@ CloseBitMode:
     ''' </summary>
     Private Function Get_FTDevice_Description(ByVal DeviceIndex As Integer) As Integer
 
-        Dim sDescription As String = Space(FT_BITMODE_SYNC_FIFO)
+        Dim sDescription As String = Space(64)
 
         FT_Status = FT_GetDeviceString(DeviceIndex, sDescription, &H40000002)
         If FT_Status = 0 Then
