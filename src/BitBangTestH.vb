@@ -15,11 +15,11 @@ Public Module BitBangTestH
 #Region "D2XX の関数"
     ' FT_ListDevices: 接続されているデバイスの数 (FT_LIST_NUMBER_ONLY)
     Public Declare Function FT_GetNumberOfDevices Lib "FTD2XX.DLL" Alias "FT_ListDevices" _
-        (ByRef arg1 As Integer, ByVal arg2 As String, ByVal dwFlags As Integer) As Integer
+        (ByRef pvArg1 As Integer, ByVal pvArg2 As String, ByVal dwFlags As Integer) As Integer
 
     ' FT_ListDevices: インデックスで指定したデバイスの説明またはシリアル番号
     Public Declare Function FT_GetDeviceString Lib "FTD2XX.DLL" Alias "FT_ListDevices" _
-        (ByVal arg1 As Integer, ByVal arg2 As String, ByVal dwFlags As Integer) As Integer
+        (ByVal pvArg1 As Integer, ByVal pvArg2 As String, ByVal dwFlags As Integer) As Integer
 
     Public Declare Function FT_OpenByIndex Lib "FTD2XX.DLL" Alias "FT_Open" _
         (ByVal iDevice As Integer, ByRef ftHandle As IntPtr) As Integer
